@@ -79,6 +79,10 @@ Module modAwardStatistics
         BAND_10m = 9
         BAND_6m = 10
         BAND_2m = 11
+        ''' <summary>
+        ''' The last band index that DXCCcounts holds.
+        ''' </summary>
+        BAND_All = 11
         BAND_None = 255
     End Enum
 
@@ -102,6 +106,10 @@ Module modAwardStatistics
         MODE_Phone = 2
         MODE_RTTY = 3
         MODE_Digital = 4
+        ''' <summary>
+        ''' The last mode index that DXCCcounts holds, since Digital is counted under RTTY.
+        ''' </summary>
+        MODE_Full = 3
         MODE_None = 255
     End Enum
 
@@ -508,7 +516,7 @@ Module modAwardStatistics
     ''' <summary>
     ''' Reads the setup XML at SetupFileName into SetupData. With MasksOnly, only the four mode
     ''' masks are refreshed and every other setting keeps its current value. A missing parameter
-    ''' reads as "".
+    ''' reads as "", and so does every parameter while there is no setup file yet (first use).
     ''' </summary>
     Public Function LoadSetupData(ByVal MasksOnly As Boolean, Optional ByRef ErrMsg As String = "") As Boolean
         Try
@@ -516,7 +524,7 @@ Module modAwardStatistics
             Dim Lines() As String = Nothing
             Dim ds As New System.Data.DataSet
 
-            If Not LoadXMLdata(SetupFileName, ds, Lines, ErrMsg) Then Throw New ApplicationException(ErrMsg)
+            If My.Computer.FileSystem.FileExists(SetupFileName) AndAlso Not LoadXMLdata(SetupFileName, ds, Lines, ErrMsg) Then Throw New ApplicationException(ErrMsg)
 
             If Not MasksOnly Then
                 SetupData.LogFileType = GetSetupDataParameter(ds, "LogFileType")

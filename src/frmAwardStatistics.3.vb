@@ -226,8 +226,8 @@ Partial Public Class frmAwardStatistics
             SelectedBand = enumBand.BAND_Any
             SelectedMode = enumMode.MODE_Mixed
             ' Card and LOTW are the confirmation methods selected at start.
-            Me(enumMethod.Card) = True
-            Me(enumMethod.LOTW) = True
+            SelectedMethod(enumMethod.Card) = True
+            SelectedMethod(enumMethod.LOTW) = True
             IsStartup = False
 
         Catch ex As System.Exception

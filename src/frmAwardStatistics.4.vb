@@ -414,7 +414,7 @@ Partial Public Class frmAwardStatistics
 
     End Sub
 
-    Private Sub picMap_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub picMap_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picMap.MouseUp
 
         Try
             ' Nothing is written unless the user answers Yes and then confirms the dialog.
@@ -494,6 +494,7 @@ Partial Public Class frmAwardStatistics
 
         ' The main form is hidden while the other screen is dealt with and shown again afterwards.
         Me.Hide()
+        frmAbout.ShowDialog()
         frmAbout.Dispose()
         Me.Show()
 

@@ -273,8 +273,20 @@ Partial Public Class frmAwardStatistics
    End Function
 
    Private Function LoadXMLlog(Optional ByRef ErrMsg As String = "") As Boolean
-      ErrMsg = "XML log file processing not yet implemented."
-      Return False
+      Try
+         Dim dsXML As New DataSet
+
+         ' The DataSet file holds the log in the table that SetupData.LogTable names, which is
+         ' where ProcessLog looks for it.
+         If Not LoadXMLdata(SetupData.LogFileName, dsXML, Nothing, ErrMsg) Then Throw New ApplicationException(ErrMsg)
+         If Not ProcessLog(dsXML, ErrMsg) Then Throw New ApplicationException(ErrMsg)
+         Return True
+
+      Catch Ex As Exception
+         LogException(Ex, True)
+         ErrMsg = Ex.Message
+         Return False
+      End Try
    End Function
 
    Private Function ProcessLog(ByRef dsLog As DataSet, Optional ByRef ErrMsg As String = "") As Boolean
@@ -438,7 +450,7 @@ Partial Public Class frmAwardStatistics
                For q As enumMethod = enumMethod.Any To CType(6, enumMethod)
                   ' Status starts at Needed and rises to the best status among the methods the
                   ' user has selected.
-                  If StatusDesired(q) Then Status = CType(Math.Max(LogData(Rec).Status(q), Status), enumStatus)
+                  If SelectedMethod(q) Then Status = CType(Math.Max(LogData(Rec).Status(q), Status), enumStatus)
                Next
                ' Each cell keeps the highest status seen. A later, weaker record never lowers a
                ' cell.

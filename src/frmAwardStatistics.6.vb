@@ -53,7 +53,7 @@ Partial Public Class frmAwardStatistics
                             ' the status.
                             For RecMethod = enumMethod.Any To 6
                                 If eQSLokay Then
-                                    If ShowDXCCGrid(RecMethod) Then Status = CType(Math.Max(LogData(I).Status(RecMethod), Status), enumStatus)
+                                    If SelectedMethod(RecMethod) Then Status = CType(Math.Max(LogData(I).Status(RecMethod), Status), enumStatus)
                                 Else
                                     Select Case RecMethod
                                         Case enumMethod.Any, enumMethod.Electronic, enumMethod.eQSL

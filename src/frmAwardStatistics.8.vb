@@ -146,15 +146,15 @@ Partial Public Class frmAwardStatistics
                 End If
 
                 'plot RTTY box
-                If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Digital, enumStatus.STATUS_Confirmed)) > 0 Then
-                    ' The RTTY column and bar are fed by the MODE_Digital counts.
+                If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_RTTY, enumStatus.STATUS_Confirmed)) > 0 Then
+                    ' The RTTY column and bar are fed by the MODE_RTTY counts, where Digital is counted too.
                     nHeaderRTTY_Worked = CUShort(nHeaderRTTY_Worked + 1)
                     nHeaderRTTY_Confirmed = CUShort(nHeaderRTTY_Confirmed + 1)
 
                     dataDXCClist.Rows(nEntity - 1).Cells(4).Value = "Confirmed"
                     dataDXCClist.Rows(nEntity - 1).Cells(4).Style.BackColor = System.Drawing.Color.FromArgb(CInt(Val(SetupData.ConfirmedColor)))
                 Else
-                    If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Digital, enumStatus.STATUS_Worked)) > 0 Then
+                    If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_RTTY, enumStatus.STATUS_Worked)) > 0 Then
                         nHeaderRTTY_Worked = CUShort(nHeaderRTTY_Worked + 1)
 
                         dataDXCClist.Rows(nEntity - 1).Cells(4).Value = "Worked"
@@ -167,7 +167,7 @@ Partial Public Class frmAwardStatistics
             Next nEntity
 
             ' nMode is used directly as the enumMode value. Column nMode + 1 therefore relies on
-            ' enumMode numbering Mixed, CW, Phone and Digital as 0 to 3.
+            ' enumMode numbering Mixed, CW, Phone and RTTY as 0 to 3.
             For nMode = 0 To 3
                 dataChartWorked.Columns(nMode + 1).HeaderText = DXCCcounts(0, SelectedBand, nMode, enumStatus.STATUS_Worked)
                 dataChartConfirmed.Columns(nMode + 1).HeaderText = DXCCcounts(0, SelectedBand, nMode, enumStatus.STATUS_Confirmed)

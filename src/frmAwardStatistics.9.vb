@@ -6,6 +6,63 @@ Partial Public Class frmAwardStatistics
 
 #Region "Procedures"
     ''' <summary>
+    ''' The StateData index of each state, in the order LoadMapData fills StateData.
+    ''' </summary>
+    Private Enum StateCode As Short
+        AL = 0
+        AZ = 1
+        AR = 2
+        CA = 3
+        CO = 4
+        CT = 5
+        DE = 6
+        FL = 7
+        GA = 8
+        ID = 9
+        IL = 10
+        [IN] = 11
+        IA = 12
+        KS = 13
+        KY = 14
+        LA = 15
+        [ME] = 16
+        MD = 17
+        MA = 18
+        MI = 19
+        MN = 20
+        MS = 21
+        MO = 22
+        MT = 23
+        NE = 24
+        NV = 25
+        NH = 26
+        NJ = 27
+        NM = 28
+        NY = 29
+        NC = 30
+        ND = 31
+        OH = 32
+        OK = 33
+        [OR] = 34
+        PA = 35
+        RI = 36
+        SC = 37
+        SD = 38
+        TN = 39
+        TX = 40
+        UT = 41
+        VT = 42
+        VA = 43
+        WA = 44
+        WV = 45
+        WI = 46
+        WY = 47
+        DC = 48
+        AK = 49
+        HI = 50
+    End Enum
+
+    ''' <summary>
     ''' Colours the label of state S. S is compared against StateCode members, so callers pass a
     ''' StateCode value as a Short. A value that matches no Case leaves every label unchanged and
     ''' raises no error.

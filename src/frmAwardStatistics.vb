@@ -7,6 +7,7 @@ Partial Public Class frmAwardStatistics
     ''' Upper bound is 6, so this holds seven flags, indices 0 to 6.
     ''' </summary>
     Private propSelectedMethod(6) As Boolean
+    Private IsStartup As Boolean
 
     Private ChartNeededColor As Color = Color.FromArgb(255, 192, 192)
     Private ChartWorkedColor As Color = Color.FromArgb(255, 255, 128)

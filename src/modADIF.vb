@@ -253,7 +253,7 @@ Public Module modADIF
 
     End Function
 
-    Public Function ADIF_TranslateModeEnum(ByVal strMode As String) As modAwardStatistics.enumMode
+    Friend Function ADIF_TranslateModeEnum(ByVal strMode As String) As modAwardStatistics.enumMode
 
         'returns a mode type enumeration "CW", "PH", "RTTY", "DIG" given the specific
         'ADIF mode like "SSB, AM, DV16, OLIVIA32", etc...

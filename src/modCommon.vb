@@ -327,6 +327,24 @@ Module modCommon
 
 #Region " Functions "
 
+	''' <summary>
+	''' Adds a string column with the given null rule and default value. Returns False with ErrMsg
+	''' set on failure.
+	''' </summary>
+	Friend Function AddDataColumn(ByRef t As DataTable, ByVal ColumnName As String, ByVal AllowDBNull As Boolean, ByVal DefaultValue As String, Optional ByRef ErrMsg As String = "") As Boolean
+		Try
+			Dim c As DataColumn = t.Columns.Add(ColumnName, GetType(String))
+
+			c.AllowDBNull = AllowDBNull
+			c.DefaultValue = DefaultValue
+			ErrMsg = ""
+			Return True
+		Catch ex As Exception
+			ErrMsg = ex.Message
+			Return False
+		End Try
+	End Function
+
 	Friend Function AppData() As String
 		Return Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
 	End Function
@@ -871,6 +889,21 @@ Module modCommon
 	End Function
 
 	''' <summary>
+	''' Reads a DataSet XML file into ds. Lines is the caller's line buffer and is left as it is.
+	''' Returns False with ErrMsg set on failure.
+	''' </summary>
+	Friend Function LoadXMLdata(ByVal FileName As String, ByRef ds As DataSet, ByRef Lines() As String, Optional ByRef ErrMsg As String = "") As Boolean
+		Try
+			ds.ReadXml(FileName)
+			ErrMsg = ""
+			Return True
+		Catch ex As Exception
+			ErrMsg = ex.Message
+			Return False
+		End Try
+	End Function
+
+	''' <summary>
 	''' Appends to "&lt;MyName&gt; Error Log.txt" under MyDataPath, creating the folder first. The
 	''' dash and equals lines match the header length.
 	''' </summary>
@@ -916,6 +949,21 @@ Module modCommon
 		Catch ex As Exception
 			ErrMsg = ex.Message
 			If Not IsNothing(Reader) Then Reader.Close()
+			Return False
+		End Try
+	End Function
+
+	''' <summary>
+	''' Writes ds as an XML file, creating its folder first. Returns False with ErrMsg set on failure.
+	''' </summary>
+	Friend Function SaveXMLdata(ByVal FileName As String, ByVal ds As DataSet, Optional ByRef ErrMsg As String = "") As Boolean
+		Try
+			Directory.CreateDirectory(Path.GetDirectoryName(FileName))
+			ds.WriteXml(FileName)
+			ErrMsg = ""
+			Return True
+		Catch ex As Exception
+			ErrMsg = ex.Message
 			Return False
 		End Try
 	End Function
@@ -1099,6 +1147,13 @@ Module modCommon
 	End Sub
 
 	''' <summary>
+	''' Called once at start-up. Nothing in the program reads a character table, so there is nothing
+	''' to set up.
+	''' </summary>
+	Friend Sub InitASCII()
+	End Sub
+
+	''' <summary>
 	''' These values must be set before LogException runs, because its header and log path use
 	''' MyName, MyVersion, MyReleaseDate and MyDataPath.
 	''' </summary>
@@ -1151,20 +1206,20 @@ Module modCommon
 		' If midnight passed between reading Today and Timer, both are read again so the date and
 		' the seconds belong to the same day. Timer counts seconds since midnight, and a day has
 		' 86400. At noon (Timer 43200) with dt 1.5, the end time is today plus 43201.5/86400.
-		CurTimer = Timer
+		CurTimer = DateAndTime.Timer
 
 		' See if date just changed.
 		If Date.FromOADate(CurDate) <> Today Then
 			' Yes - reset date and timer.
 			CurDate = Today.ToOADate
-			CurTimer = Timer
+			CurTimer = DateAndTime.Timer
 		End If
 
 		' Derived from "Frac(Now)".
 		EndTime = CurDate + (CurTimer + dt) / 86400#
 
 		' Allow other events to run.
-		Do Until Date.FromOADate(Today.ToOADate + Timer / 86400) >= Date.FromOADate(EndTime)
+		Do Until Date.FromOADate(Today.ToOADate + DateAndTime.Timer / 86400) >= Date.FromOADate(EndTime)
 			' With EventsOK False no messages are pumped, so the windows do not respond for dt
 			' seconds.
 			If EventsOK Then Application.DoEvents()
