@@ -336,4 +336,21 @@ Public Class RuleTests
         Assert.Equal(CStr(Color.Red.ToArgb), SetupData.WorkedColor)
     End Sub
 
+    <Fact>
+    Public Sub TheSplashShowsItsTextsWhereAskedAndItsOptionsKeepItOnTopAndInTheTaskbar()
+        Dim Splash As New frmSplash()
+        Dim Area As Rectangle = Screen.PrimaryScreen.WorkingArea
+
+        Splash.Display("Award Statistics", "Version 1.0.0", "Bluefield Labs", "Copyright 2026", enumPosition.POSITION_CENTER, False, False)
+        Assert.Equal("Version 1.0.0", Splash.lblVersion.Text)
+        Assert.Equal(New Point(Area.Left + (Area.Width - Splash.Width) \ 2, Area.Top + (Area.Height - Splash.Height) \ 2), Splash.Location)
+        Assert.False(Splash.TopMost)
+        Assert.False(Splash.ShowInTaskbar)
+        Splash.Display("Award Statistics", "Version 1.0.0", "Bluefield Labs", "Copyright 2026", enumPosition.POSITION_BOTTOM_RIGHT, True, True)
+        Assert.Equal(New Point(Area.Right - Splash.Width, Area.Bottom - Splash.Height), Splash.Location)
+        Assert.True(Splash.TopMost)
+        Assert.True(Splash.ShowInTaskbar)
+        Splash.Dispose()
+    End Sub
+
 End Class
