@@ -109,8 +109,10 @@ Partial Public Class frmAwardStatistics
             Call frmSplash.Display(MyTitle, "Version " & MyVersion, "Quality Software by " & vbCrLf & _
                 "Bluefield Labs", MyCopyright, 4, False, False)
 
-            ' Entities must be loaded before the entity list is filled below.
+            ' Entities must be loaded before the entity list is filled below, and the ADIF mode
+            ' list before any log's {ADIF} mask is read.
             Call LoadDXCCentities()
+            Call InitADIF()
 
             'Load setup data or get it from the user.
             SetupFileName = CStr(MyDataPath & MyName & ".xml")

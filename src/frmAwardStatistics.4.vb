@@ -551,7 +551,7 @@ Partial Public Class frmAwardStatistics
                               "Do you want to go to the set-up form?", _
                               MsgBoxStyle.YesNo Or MsgBoxStyle.Question, _
                               "LOG DATA ERROR!") = MsgBoxResult.Yes Then    '--- if user wants to go to config page
-                        frmSetup.ShowDialog()                               '--- enables user to change config settings
+                        If frmSetup.ShowDialog() = Windows.Forms.DialogResult.OK Then Call SaveSetupData() '--- enables user to change config settings
                     Else
                         Call ExitProgram(False)                             '--- if user doesn't want to go to config page, allow program to be closed
                     End If

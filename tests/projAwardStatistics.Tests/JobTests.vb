@@ -213,6 +213,27 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub AnAdifDigitalMaskCountsFt8InAnXmlLogLoadedAtStart()
+        Dim Form As frmAwardStatistics = StartProgram(Nothing, Sub()
+                                                                   LogTable("QSOs", "BAND,MODE,DXCC,STATE,LOTW_QSL_RCVD", "20M,FT8,291,TX,N", "15M,FT8,339,,Y").WriteXml(MyDataPath & "log.xml")
+                                                                   SetupData.LogFileType = XML
+                                                                   SetupData.LogFileName = MyDataPath & "log.xml"
+                                                                   SetupData.LogTable = "QSOs"
+                                                                   ADIF_Modes = Nothing
+                                                               End Sub)
+
+        Try
+            Form.btnDigital.PerformClick()
+            Form.tabAwards.SelectedIndex = 1
+            Assert.Equal(Worked, Form.lblTX.BackColor.ToArgb)
+            Form.tabAwards.SelectedIndex = 3
+            Assert.Equal("Confirmed", RowOf(Form, 339).Cells(4).Value)
+        Finally
+            Form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BandButtonSelectsItsBand()
         Dim Form As frmAwardStatistics = StartProgram()
 

@@ -282,6 +282,39 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub ATableFixedInTheRetryDialogOfSetupIsSavedAndTheNextStartLoadsTheLog()
+        Dim Form As frmAwardStatistics = StartProgram()
+        Dim Log As String = MyDataPath & "log.xml"
+        Dim Tables As New Queue(Of String)({"Logs", "QSOs"})
+
+        LogTable("QSOs", "BAND,MODE,DXCC,STATE", "20M,CW,291,NY").WriteXml(Log)
+        Try
+            Assert.Equal({"ERROR", "LOG DATA ERROR!"},
+                         WithDialogs(Of frmSetup)(Sub() Form.mnuSetup.PerformClick(),
+                                                  Sub(Dialog)
+                                                      Dialog.cboLogFileType.SelectedIndex = Dialog.cboLogFileType.FindStringExact(XML)
+                                                      Dialog.txtLogFileName.Text = Log
+                                                      Dialog.txtLogTable.Text = Tables.Dequeue()
+                                                      Dialog.btnOK.PerformClick()
+                                                  End Sub, "Yes|OK").ToArray())
+            Assert.Equal("QSOs", SetupData.LogTable)
+        Finally
+            Form.Dispose()
+        End Try
+        SetupData = Nothing
+        Assert.Empty(AnsweringBoxes("OK", Sub()
+                                              Form = New frmAwardStatistics()
+                                              Form.Show()
+                                          End Sub))
+        Try
+            Assert.Equal("QSOs", SetupData.LogTable)
+            Assert.Equal(1, LogData.Length)
+        Finally
+            Form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub XmlFilesThatCannotBeReadReturnTheirErrorAndTheSetupFolderIsMadeOnSave()
         Dim Folder As String = NewDataFolder()
         Dim ErrMsg As String = ""

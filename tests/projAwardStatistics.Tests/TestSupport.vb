@@ -73,9 +73,10 @@ Friend Module TestSupport
     ''' <summary>
     ''' Starts the program as a user does, on the sample log: the data files and the setup file in
     ''' the data folder under this run's home, the donation screen answered by HandleDonation or
-    ''' already declined, and the main form shown, which runs its Load.
+    ''' already declined, and the main form shown, which runs its Load. Adjust may change the setup
+    ''' before it is saved.
     ''' </summary>
-    Friend Function StartProgram(Optional HandleDonation As Action(Of frmDonate) = Nothing) As frmAwardStatistics
+    Friend Function StartProgram(Optional HandleDonation As Action(Of frmDonate) = Nothing, Optional Adjust As Action = Nothing) As frmAwardStatistics
         Dim Data As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/projAwardStatistics/"
         Dim Form As frmAwardStatistics = Nothing
 
@@ -85,6 +86,7 @@ Friend Module TestSupport
         File.Copy(BinPath & "DXCC.xml", Data & "DXCC.xml")
         File.Copy(BinPath & "ADIFspec.xml", Data & "ADIFspec.xml")
         SetupFileName = Data & MyName & ".xml"
+        If Adjust IsNot Nothing Then Adjust()
         SaveSetupData()
         SetRegistryKeyValue(DonationKeyName, DonationKeyValue, CStr(HandleDonation IsNot Nothing))
         WithDialogs(Of frmDonate)(Sub()
@@ -136,9 +138,9 @@ Friend Module TestSupport
     End Sub
 
     ''' <summary>
-    ''' Runs Action while a timer hands each new form of type T to Handle, once. Modal boxes
-    ''' from MsgBox are answered with the button whose text is Answer. Returns the captions of the
-    ''' message boxes that opened.
+    ''' Runs Action while a timer hands each form of type T to Handle each time it is shown. Modal
+    ''' boxes from MsgBox are answered with the button whose text is one of Answer's "|"-separated
+    ''' texts. Returns the captions of the message boxes that opened.
     ''' </summary>
     Friend Function WithDialogs(Of T As Form)(Action As Action, Optional Handle As Action(Of T) = Nothing, Optional Answer As String = "OK") As List(Of String)
         Dim Captions As New List(Of String)
@@ -147,13 +149,14 @@ Friend Module TestSupport
 
         AddHandler Ticker.Tick,
             Sub()
+                Handled.RemoveWhere(Function(f) Not f.Visible)
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                     If Handled.Contains(f) OrElse Not f.Visible Then Continue For
                     If f.GetType().Name = "MessageBoxForm" Then
                         Handled.Add(f)
                         Captions.Add(f.Text)
                         For Each b As Button In f.Controls.OfType(Of Button).ToArray()
-                            If b.Text.Replace("&", "") = Answer Then b.PerformClick()
+                            If Answer.Split("|"c).Contains(b.Text.Replace("&", "")) Then b.PerformClick()
                         Next
                     ElseIf TypeOf f Is T AndAlso Handle IsNot Nothing Then
                         Handled.Add(f)
