@@ -527,6 +527,7 @@ Module modAwardStatistics
             If My.Computer.FileSystem.FileExists(SetupFileName) AndAlso Not LoadXMLdata(SetupFileName, ds, Lines, ErrMsg) Then Throw New ApplicationException(ErrMsg)
 
             If Not MasksOnly Then
+                SetupData.TemplateName = GetSetupDataParameter(ds, "TemplateName")
                 SetupData.LogFileType = GetSetupDataParameter(ds, "LogFileType")
 
                 SetupData.LogFileName = GetSetupDataParameter(ds, "LogFileName")
@@ -986,7 +987,8 @@ Module modAwardStatistics
             SetSetupDataParameter("ConfirmedeQSLField2", "", NewDS)
             SetSetupDataParameter("ConfirmedeQSLMask2", "", NewDS)
 
-            SaveSetupData()
+            Dim ErrMsg As String = ""
+            If Not SaveXMLdata(SetupFileName, NewDS, ErrMsg) Then Throw New ApplicationException(ErrMsg)
         Catch ex As Exception
             LogException(ex, True)
             AbortProgram = True

@@ -58,7 +58,7 @@ Partial Public Class frmAwardStatistics
     Private Sub frmAwardStats_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         Try
-            WindowPosition = Location
+            If WindowState <> FormWindowState.Minimized Then WindowPosition = Location
             ' When the program is already aborting, neither the mask question nor the save runs.
             If Not AbortProgram Then
                 If MasksChanged() = True Then
@@ -157,7 +157,7 @@ Partial Public Class frmAwardStatistics
                         AbortProgram = True
                         ExitProgram(False)
                     Case MsgBoxResult.Cancel
-                        My.Computer.FileSystem.DeleteFile(SetupFileName)
+                        If My.Computer.FileSystem.FileExists(SetupFileName) Then My.Computer.FileSystem.DeleteFile(SetupFileName)
                         AbortProgram = True
                         ExitProgram(False)
                 End Select

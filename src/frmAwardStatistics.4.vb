@@ -27,7 +27,7 @@ Partial Public Class frmAwardStatistics
         ByVal e As System.EventArgs _
         ) Handles Me.Move
         Try
-            WindowPosition = Me.Location
+            If WindowState <> FormWindowState.Minimized Then WindowPosition = Me.Location
         Catch ex As Exception
             Call LogException(ex, True)
             AbortProgram = True

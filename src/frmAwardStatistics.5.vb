@@ -134,7 +134,7 @@ Partial Public Class frmAwardStatistics
       Dim Value As Object = Nothing
       Dim FieldName As String = ""
       Dim strArray() As String
-      Dim Rec As UInteger
+      Dim Rec As Integer
       Dim strContent As String = ""
       Dim drow As DataRow = Nothing
 
@@ -165,9 +165,9 @@ Partial Public Class frmAwardStatistics
 
          barLogProgress.Visible = True
          barLogProgress.Minimum = 0
-         barLogProgress.Maximum = strArray.Length - 1
+         barLogProgress.Maximum = Math.Max(strArray.Length - 1, 0)
 
-         For Rec = 0 To CUInt(strArray.Length - 1)
+         For Rec = 0 To strArray.Length - 1
             barLogProgress.Value = CInt(Rec)
             pnlLoadProgress.Update()
             strADIlog = strArray(CInt(Rec))
@@ -240,8 +240,9 @@ Partial Public Class frmAwardStatistics
    End Function
 
    Private Function LoadMDBlog(Optional ByRef ErrMsg As String = "") As Boolean
+      Dim ADOcn As OleDb.OleDbConnection = Nothing
       Try
-         Dim ADOcn As New OleDb.OleDbConnection        'ADO database connection
+         ADOcn = New OleDb.OleDbConnection        'ADO database connection
          Dim dsMDB As New DataSet             'ADO DataSet "cache" 
          Dim SQLstring As String              'SQL query 
          Dim Adapter As OleDb.OleDbDataAdapter
@@ -265,6 +266,7 @@ Partial Public Class frmAwardStatistics
          Return True
 
       Catch Ex As Exception
+         If ADOcn IsNot Nothing Then ADOcn.Close()
          LogException(Ex, True)
          ErrMsg = Ex.Message
          Return False

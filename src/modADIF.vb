@@ -63,7 +63,7 @@ Public Module modADIF
             strFieldData = Mid(strField, 2)
 
             'The line to the left of the > is the field name and length header
-            Dim F() As String = Split(strFieldData, ">")
+            Dim F() As String = Split(strFieldData, ">", 2)
 
             'Split the header into the Name and the Length
             Dim P() As String = Split(F(0), ":")

@@ -215,7 +215,7 @@ Module modCommon
 	Friend Const SWP_NOMOVE As Integer = &H2
 	Friend Const SWP_NOSIZE As Integer = &H1
 
-	Friend Const FLAGS As Boolean = SWP_NOMOVE Or SWP_NOSIZE
+	Friend Const FLAGS As Integer = SWP_NOMOVE Or SWP_NOSIZE
 	Friend Const HWND_TOPMOST As Integer = -1
 	Friend Const HWND_NOTOPMOST As Integer = -2
 
@@ -435,7 +435,7 @@ Module modCommon
 
 	''' <summary>
 	''' Returns the decimal value as text, e.g. "1F" in base 16 gives "31". It returns "-1" for a
-	''' base outside 2..36, for a digit not below N, or for empty input.
+	''' base outside 2..36, for a digit not below N or a character that is no digit, or for empty input.
 	''' </summary>
 	Friend Function FromBaseN(ByVal BaseN As String, ByVal N As Short) As String
 		Dim value As Integer
@@ -458,7 +458,9 @@ Module modCommon
 					Case "0" To "9"
 						digit = Val(current_char)
 					Case "A" To "Z"
-						digit = Asc(current_char) - Asc("A") + 10
+						digit = Asc(UCase(current_char)) - Asc("A") + 10
+					Case Else
+						digit = N
 				End Select
 
 				If digit > N - 1 Then
@@ -659,32 +661,35 @@ Module modCommon
 		Else
 			' Each unit word becomes ",code|", where code is a DateAdd interval (yyyy, m, d, h, n,
 			' s). So "2H30M" turns into "2,h|30,n|", and every piece reads as "count,interval".
+			' The text is upper-cased and matched case-sensitively, so a lower-case code is never
+			' matched again, and each word is replaced before the single letters it contains.
 			strText = Replace(strText, " ", "", , , CompareMethod.Text)
-			strText = Replace(strText, "YEARS", ",yyyy|", , , CompareMethod.Text)
-			strText = Replace(strText, "YEAR", ",yyyy|", , , CompareMethod.Text)
-			strText = Replace(strText, "YR", ",yyyy|", , , CompareMethod.Text)
-			strText = Replace(strText, "Y", ",yyyy|", , , CompareMethod.Text)
-			strText = Replace(strText, "MONTHS", ",m|", , , CompareMethod.Text)
-			strText = Replace(strText, "MONTH", ",m|", , , CompareMethod.Text)
-			strText = Replace(strText, "MON", ",m|", , , CompareMethod.Text)
-			strText = Replace(strText, "DAYS", ",d|", , , CompareMethod.Text)
-			strText = Replace(strText, "DAY", ",d|", , , CompareMethod.Text)
-			strText = Replace(strText, "D", ",d|", , , CompareMethod.Text)
-			strText = Replace(strText, "HOURS", ",h|", , , CompareMethod.Text)
-			strText = Replace(strText, "HOUR", ",h|", , , CompareMethod.Text)
-			strText = Replace(strText, "HRS", ",h|", , , CompareMethod.Text)
-			strText = Replace(strText, "HR", ",h|", , , CompareMethod.Text)
-			strText = Replace(strText, "H", ",h|", , , CompareMethod.Text)
-			strText = Replace(strText, "MINUTES", ",n|", , , CompareMethod.Text)
-			strText = Replace(strText, "MINUTE", ",n|", , , CompareMethod.Text)
-			strText = Replace(strText, "MINS", ",n|", , , CompareMethod.Text)
-			strText = Replace(strText, "MIN", ",n|", , , CompareMethod.Text)
-			strText = Replace(strText, "M", ",n|", , , CompareMethod.Text)
-			strText = Replace(strText, "SECONDS", ",s|", , , CompareMethod.Text)
-			strText = Replace(strText, "SECOND", ",s|", , , CompareMethod.Text)
-			strText = Replace(strText, "SECS", ",s|", , , CompareMethod.Text)
-			strText = Replace(strText, "SEC", ",s|", , , CompareMethod.Text)
-			strText = Replace(strText, "S", ",s|", , , CompareMethod.Text)
+			strText = UCase(strText)
+			strText = Replace(strText, "YEARS", ",yyyy|", , , CompareMethod.Binary)
+			strText = Replace(strText, "YEAR", ",yyyy|", , , CompareMethod.Binary)
+			strText = Replace(strText, "YR", ",yyyy|", , , CompareMethod.Binary)
+			strText = Replace(strText, "MONTHS", ",m|", , , CompareMethod.Binary)
+			strText = Replace(strText, "MONTH", ",m|", , , CompareMethod.Binary)
+			strText = Replace(strText, "MON", ",m|", , , CompareMethod.Binary)
+			strText = Replace(strText, "DAYS", ",d|", , , CompareMethod.Binary)
+			strText = Replace(strText, "DAY", ",d|", , , CompareMethod.Binary)
+			strText = Replace(strText, "Y", ",yyyy|", , , CompareMethod.Binary)
+			strText = Replace(strText, "HOURS", ",h|", , , CompareMethod.Binary)
+			strText = Replace(strText, "HOUR", ",h|", , , CompareMethod.Binary)
+			strText = Replace(strText, "HRS", ",h|", , , CompareMethod.Binary)
+			strText = Replace(strText, "HR", ",h|", , , CompareMethod.Binary)
+			strText = Replace(strText, "H", ",h|", , , CompareMethod.Binary)
+			strText = Replace(strText, "MINUTES", ",n|", , , CompareMethod.Binary)
+			strText = Replace(strText, "MINUTE", ",n|", , , CompareMethod.Binary)
+			strText = Replace(strText, "MINS", ",n|", , , CompareMethod.Binary)
+			strText = Replace(strText, "MIN", ",n|", , , CompareMethod.Binary)
+			strText = Replace(strText, "M", ",n|", , , CompareMethod.Binary)
+			strText = Replace(strText, "SECONDS", ",s|", , , CompareMethod.Binary)
+			strText = Replace(strText, "SECOND", ",s|", , , CompareMethod.Binary)
+			strText = Replace(strText, "D", ",d|", , , CompareMethod.Binary)
+			strText = Replace(strText, "SECS", ",s|", , , CompareMethod.Binary)
+			strText = Replace(strText, "SEC", ",s|", , , CompareMethod.Binary)
+			strText = Replace(strText, "S", ",s|", , , CompareMethod.Binary)
 
 			' Trailing "|" characters are removed so Split yields no empty last piece, which would
 			' have no interval at index 1.
@@ -748,7 +753,7 @@ Module modCommon
 	Friend Function IsLowerCase(ByRef xChar As String) As Boolean
 		Dim c As String = Left$(xChar, 1)
 
-		If c >= "a" And c <= "z" Then
+		If String.CompareOrdinal(c, "a") >= 0 And String.CompareOrdinal(c, "z") <= 0 Then
 			Return True
 		Else
 			Return False
@@ -823,7 +828,7 @@ Module modCommon
 	Friend Function IsUpperCase(ByRef xChar As String) As Boolean
 		Dim c As String = Left$(xChar, 1)
 
-		If c >= "A" And c <= "Z" Then
+		If String.CompareOrdinal(c, "A") >= 0 And String.CompareOrdinal(c, "Z") <= 0 Then
 			Return True
 		Else
 			Return False
@@ -1058,6 +1063,7 @@ Module modCommon
 
 			Request = WebRequest.Create(WebURL)
 			Response = Request.GetResponse
+			Response.Close()
 
 			WebSiteIsAvailable = True
 		Catch ex As WebException
@@ -1074,8 +1080,8 @@ Module modCommon
 
 		' The directory is the text before the last "\".
 		i = InStrRev(FileName, "\", , CompareMethod.Text)
-		DirPath = Left$(FileName, i - 1)
-		If Not Directory.Exists(DirPath) Then
+		DirPath = Left$(FileName, Math.Max(i - 1, 0))
+		If DirPath <> "" AndAlso Not Directory.Exists(DirPath) Then
 			If CreateDirectory Then
 				Try
 					Directory.CreateDirectory(DirPath)

@@ -116,7 +116,7 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub AdifHeaderFieldsBeforeEohAreNotContacts()
+    Public Sub AdifHeaderFieldsBeforeEohAreNotContactsAndAHeaderAloneIsAnEmptyLog()
         UseSampleLog()
         File.WriteAllText(MyDataPath & "log.adi", "Exported log <BAND:3>40M" & vbLf & "<EOH>" & vbLf & "<BAND:3>20M <MODE:2>CW <EOR>" & vbLf)
         SetupData.LogFileName = MyDataPath & "log.adi"
@@ -124,6 +124,12 @@ Public Class RuleTests
         Assert.True(CBool(Run(NewMainForm(), "LoadADIlog", "")))
         Assert.Single(LogData)
         Assert.Equal(enumBand.BAND_20m, LogData(0).Band)
+
+        File.WriteAllText(MyDataPath & "log.adi", "Exported log" & vbLf & "<EOH>" & vbLf)
+        Dim Loaded As Boolean = False
+        Assert.Empty(AnsweringBoxes("OK", Sub() Loaded = CBool(Run(NewMainForm(), "LoadADIlog", ""))))
+        Assert.True(Loaded)
+        Assert.Empty(LogData)
     End Sub
 
     <Fact>
@@ -156,6 +162,16 @@ Public Class RuleTests
         Assert.True(LoadSetupData(True))
         Assert.Equal("kept", SetupData.LogFileName)
         Assert.Equal("CW|PCW", SetupData.Masks.CWmask)
+    End Sub
+
+    <Fact>
+    Public Sub ANewSetupFileHoldsTheDefaultMasks()
+        NewDataFolder()
+        CreateSetupFile()
+
+        Assert.True(LoadSetupData(False))
+        Assert.Equal("CW", SetupData.Masks.CWmask)
+        Assert.Equal("SSB|LSB|USB|AM|FM", SetupData.Masks.PhoneMask)
     End Sub
 
     <Fact>
@@ -235,6 +251,56 @@ Public Class RuleTests
         Assert.Equal(New Point(10, -20), LocationFromString("{X=10,Y=-20}"))
         Assert.Equal(Point.Empty, LocationFromString("0,0"))
         Assert.Equal(Point.Empty, LocationFromString("{X=5}"))
+    End Sub
+
+    <Fact>
+    Public Sub DurationsInWordUnitsAddUpFromTheBaseDay()
+        Dim Base As Date = Date.FromOADate(0)
+
+        Assert.Equal(Base.AddHours(2).AddMinutes(30), GetTimeFromString("2H30M"))
+        Assert.Equal(Base.AddDays(2), GetTimeFromString("2 days"))
+        Assert.Equal(Base.AddMonths(3).AddYears(1), GetTimeFromString("1 Year 3 months"))
+        Assert.Equal(Base.AddHours(1).AddSeconds(5), GetTimeFromString("1 hour 5 seconds"))
+    End Sub
+
+    <Fact>
+    Public Sub IsLowerCaseAndIsUpperCaseTellTheCaseOfALetter()
+        Assert.True(IsLowerCase("q"))
+        Assert.False(IsLowerCase("Q"))
+        Assert.True(IsUpperCase("Q"))
+        Assert.False(IsUpperCase("q"))
+    End Sub
+
+    <Fact>
+    Public Sub EachWebSiteCheckReleasesItsConnection()
+        Dim Port As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Port.Start()
+        Dim Url As String = "http://127.0.0.1:" & CType(Port.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        Port.Stop()
+        Dim Server As New Net.HttpListener()
+        Server.Prefixes.Add(Url)
+        Server.Start()
+        Dim Serving As New Threading.Thread(Sub()
+                                                 Try
+                                                     Do
+                                                         Dim Context As Net.HttpListenerContext = Server.GetContext()
+                                                         Context.Response.OutputStream.Write({79, 75}, 0, 2)
+                                                         Context.Response.Close()
+                                                     Loop
+                                                 Catch ex As Exception
+                                                 End Try
+                                             End Sub) With {.IsBackground = True}
+        Serving.Start()
+
+        Try
+            ' Two connections a host is the default limit, so a third check waits for one that a
+            ' check before it has left open.
+            For i As Integer = 1 To 3
+                Assert.True(WebSiteIsAvailable(Url))
+            Next
+        Finally
+            Server.Close()
+        End Try
     End Sub
 
     <Fact>
