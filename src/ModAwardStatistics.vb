@@ -1007,16 +1007,12 @@ Module modAwardStatistics
             Dim ErrMsg As String = ""
             Dim ds As New DataSet()
             Dim t As DataTable
-            Dim SearchCriterium As String
-            Dim SortKey As String
             Dim r() As DataRow
 
             If Not LoadXMLdata(MyDataPath & "DXCC.xml", ds, Nothing, ErrMsg) Then Throw New ApplicationException(ErrMsg)
 
             t = ds.Tables("DXCC")
-            SearchCriterium = "EntityCode > 0"
-            SortKey = "EntityName ASC"
-            r = t.Select(SearchCriterium, SortKey)
+            r = t.Select("EntityCode > 0", "EntityName ASC")
 
             NrEntities = CUShort(r.Length)
 
@@ -1230,9 +1226,9 @@ Module modAwardStatistics
     Public Sub SaveSetupData()
         Try
             Dim ds As New System.Data.DataSet(MyName)
-            Dim ErrMsg1 As String = ""
+            Dim ErrMsg As String = ""
 
-            CreateSetupDataTable(ds, ErrMsg1)
+            CreateSetupDataTable(ds, ErrMsg)
 
             SetSetupDataParameter("TemplateName", SetupData.TemplateName, ds)
             SetSetupDataParameter("LogFileType", SetupData.LogFileType, ds)
@@ -1300,8 +1296,7 @@ Module modAwardStatistics
             SetSetupDataParameter("DXCCchartColor", SetupData.DXCCchartColor, ds)
             SetSetupDataParameter("DXCClistColor", SetupData.DXCClistColor, ds)
 
-            Dim ErrMsg2 As String = ""
-            If Not SaveXMLdata(SetupFileName, ds, ErrMsg2) Then Throw New ApplicationException(ErrMsg2)
+            If Not SaveXMLdata(SetupFileName, ds, ErrMsg) Then Throw New ApplicationException(ErrMsg)
         Catch ex As Exception
             LogException(ex, True)
             AbortProgram = True

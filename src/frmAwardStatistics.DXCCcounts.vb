@@ -11,12 +11,7 @@ Partial Public Class frmAwardStatistics
     Private Sub GetDXCCcounts(ByVal DeletedOkay As Boolean,
                               ByVal eQSLokay As Boolean) 'Tabulate totals of Worked, Confirmed, etc. in counters
 
-        Const CHARSEPARATOR As Char = "|"
-
-        Dim LineIn As String
         Dim RecNr As UInt16
-        Dim Freq As String
-        Dim intFrq As Integer
         Dim Band As enumBand
         Dim Mode As enumMode
         Dim Status As enumStatus

@@ -13,10 +13,6 @@ Partial Public Class frmAwardStatistics
 
 #End Region
 
-#Region "Controls"
-
-#End Region
-
 #Region "Event Procedures"
 
     ''' <summary>
@@ -38,7 +34,6 @@ Partial Public Class frmAwardStatistics
     Private Sub btnCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCard.Click
 
         Try
-            Dim ErrorMessage As String = ""
             ' Toggling through the property also stores the value, recomputes the Any slot,
             ' recolours this button and refreshes the display.
             SelectedMethod(enumMethod.Card) = Not SelectedMethod(enumMethod.Card)
@@ -71,7 +66,6 @@ Partial Public Class frmAwardStatistics
     Private Sub btnDirect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDirect.Click
 
         Try
-            Dim ErrorMessage As String = ""
             SelectedMethod(enumMethod.Direct) = Not SelectedMethod(enumMethod.Direct)
             If SelectedMethod(enumMethod.Direct) Then
                 btnDirect.BackColor = Color.FromArgb(CInt(SetupData.ButtonHighlightColor))
@@ -96,7 +90,6 @@ Partial Public Class frmAwardStatistics
     Private Sub btnBureau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBureau.Click
 
         Try
-            Dim ErrorMessage As String = ""
             SelectedMethod(enumMethod.Bureau) = Not SelectedMethod(enumMethod.Bureau)
             If SelectedMethod(enumMethod.Bureau) Then
                 btnBureau.BackColor = Color.FromArgb(CInt(SetupData.ButtonHighlightColor))
@@ -121,7 +114,6 @@ Partial Public Class frmAwardStatistics
     Private Sub btnElectronic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnElectronic.Click
 
         Try
-            Dim ErrorMessage As String = ""
             SelectedMethod(enumMethod.Electronic) = Not SelectedMethod(enumMethod.Electronic)
             If SelectedMethod(enumMethod.Electronic) Then
                 btnElectronic.BackColor = Color.FromArgb(CInt(SetupData.ButtonHighlightColor))
@@ -146,7 +138,6 @@ Partial Public Class frmAwardStatistics
     Private Sub btnLOTW_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLOTW.Click
 
         Try
-            Dim ErrorMessage As String = ""
             SelectedMethod(enumMethod.LOTW) = Not SelectedMethod(enumMethod.LOTW)
             If SelectedMethod(enumMethod.LOTW) Then
                 btnLOTW.BackColor = Color.FromArgb(CInt(SetupData.ButtonHighlightColor))
@@ -171,7 +162,6 @@ Partial Public Class frmAwardStatistics
     Private Sub btneQSL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btneQSL.Click
 
         Try
-            Dim ErrorMessage As String = ""
             SelectedMethod(enumMethod.eQSL) = Not SelectedMethod(enumMethod.eQSL)
             If SelectedMethod(enumMethod.eQSL) Then
                 btneQSL.BackColor = Color.FromArgb(CInt(SetupData.ButtonHighlightColor))
@@ -538,9 +528,7 @@ Partial Public Class frmAwardStatistics
 
         Try
             Dim ErrorMessage As String = ""
-            Dim DialogResult As System.Windows.Forms.DialogResult
-            DialogResult = frmSetup.ShowDialog()
-            If DialogResult = Windows.Forms.DialogResult.OK Then
+            If frmSetup.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Call SaveSetupData()
                 Me.Refresh()   '--- to ensure correct display of workspace window
                 ' This repeats until the log loads. Each failure offers the setup form again or
@@ -590,7 +578,6 @@ Partial Public Class frmAwardStatistics
             SelectedBand = propSelectedBand
         End Get
         Set(ByVal vSelectedBand As enumBand)
-            Dim ErrorMessage As String = ""
             propSelectedBand = vSelectedBand
             ' Only the button matching the selected band is highlighted, and all the others go
             ' back to WhiteSmoke. A new band needs its own block here.

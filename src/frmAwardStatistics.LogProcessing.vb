@@ -25,7 +25,6 @@ Partial Public Class frmAwardStatistics
       Set(value As enumMode)
          ' Exactly one mode button is highlighted. Every assignment recalculates and redraws
          ' everything, even when the value has not changed.
-         Dim strBuff As String = ""
          propSelectedMode = value
          If propSelectedMode = enumMode.MODE_Mixed Then
             ' Colors are stored as text holding a signed 32-bit ARGB integer. Non-numeric text
@@ -68,7 +67,6 @@ Partial Public Class frmAwardStatistics
          Return LocationFromString(strBuff)
       End Get
       Set(value As System.Drawing.Point)
-         Dim strBuff As String = ""
          Dim strRegWindowPosKey As String = "HKEY_CURRENT_USER\Software\GaldaRo\" & MyName
          ' The value is written in Point.ToString() form, for example {X=10,Y=20}.
          ' LocationFromString must read that form as well as the "0,0" default.
@@ -128,7 +126,7 @@ Partial Public Class frmAwardStatistics
    End Function
 
    Private Function LoadADIlog(Optional ByRef ErrMsg As String = "") As Boolean
-      Dim i, p, FieldLen As Integer
+      Dim p, FieldLen As Integer
       Dim strADIlog As String
       Dim strField As String
       Dim Value As Object = Nothing
@@ -214,10 +212,9 @@ Partial Public Class frmAwardStatistics
          lblLoadProgressCaption.Text = "Please wait while the log data is loaded...."
          barLogProgress.Value = 0
          pnlLoadProgress.Update()
-         Dim strLogFileType As String = SetupData.LogFileType
          ' With Option Compare Text, "mdb" or "Adi" select the same loader as the uppercase
          ' values.
-         Select Case strLogFileType
+         Select Case SetupData.LogFileType
             Case "MDB"
                blnRetVal = LoadMDBlog(ErrMsg)
             Case "XML"
@@ -296,8 +293,6 @@ Partial Public Class frmAwardStatistics
       Dim drow As DataRow()
       Dim intCount, Rec, intFieldCount, Fld As Integer
       Dim strColName, strColValue As String
-      Dim FreqInKHz As Double
-      Dim strStatusBuff As String
       Dim strConfirmedCardBuff1 As String = ""
       Dim strConfirmedCardBuff2 As String = ""
       Dim strConfirmedLOTWbuff1 As String = ""

@@ -4,20 +4,6 @@ Option Explicit On
 Partial Public Class frmAwardStatistics
     Inherits System.Windows.Forms.Form
 
-#Region "Global Variables"
-#Disable Warning IDE1006 ' Naming Styles
-#Enable Warning IDE1006 ' Naming Styles
-#Disable Warning IDE1006 ' Naming Styles
-#Enable Warning IDE1006 ' Naming Styles
-#Disable Warning IDE1006 ' Naming Styles
-#Enable Warning IDE1006 ' Naming Styles
-#Disable Warning IDE1006 ' Naming Styles
-#Enable Warning IDE1006 ' Naming Styles
-#Disable Warning IDE1006 ' Naming Styles
-#Enable Warning IDE1006 ' Naming Styles
-
-#End Region
-
 #Region "Plotts"
     ''' <summary>
     ''' Fills every chart cell: each mode from Mixed to Digital, each band from BAND_Any up to 11,
@@ -362,11 +348,9 @@ Partial Public Class frmAwardStatistics
         Dim ColorHI As Color
         Dim NrWorked As Byte
         Dim NrConfirmed As Byte
-        Dim stdIso2 As String
         Dim nMap As Short
 
         Try
-            stdIso2 = ""
             NrWorked = 0
             NrConfirmed = 0
             picMap.BackColor = System.Drawing.Color.Wheat
