@@ -1059,7 +1059,7 @@ Module modAwardStatistics
 
             ReDim MapData(NrMaps - 1)
 
-            ReDim PointerArr(CInt(NrMaps - 1))
+            ReDim PointerArr(NrMaps - 1)
 
             For i = 0 To CByte(NrMaps - 1)
                 MapData(i).StateNr = DataReader.ReadByte()
@@ -1071,7 +1071,7 @@ Module modAwardStatistics
                 ' Each header entry ends in a 3-byte big-endian absolute file offset to that map's
                 ' record. For example, bytes 0, 4, 16 give 0*65536 + 4*256 + 16 = 1040. The
                 ' largest offset this can express is 16777215.
-                PointerArr(CInt(i)) = CUInt((65536 * d1) + (256 * d2) + d3)
+                PointerArr(i) = CUInt((65536 * d1) + (256 * d2) + d3)
             Next
 
             ' Each extreme starts at the far end of its range so the first value read replaces it.
@@ -1086,7 +1086,7 @@ Module modAwardStatistics
                 ' Records are reached by seeking, so they may sit anywhere in the file and in any
                 ' order. The state number is read again here and replaces the copy taken from the
                 ' header.
-                DataReader.BaseStream.Position = PointerArr(CInt(i))
+                DataReader.BaseStream.Position = PointerArr(i)
                 MapData(i).StateNr = DataReader.ReadByte()
                 MapData(i).NrParts = DataReader.ReadByte()
                 ' BinaryReader reads this UInt16 little-endian, unlike the big-endian 3-byte

@@ -652,18 +652,18 @@ Partial Public Class frmAwardStatistics
     ''' </summary>
     Private Property SelectedMethod(ByVal Method As enumMethod) As Boolean
         Get
-            SelectedMethod = propSelectedMethod(CInt(Method))
+            SelectedMethod = propSelectedMethod(Method)
         End Get
         Set(ByVal vSelectedMethod As Boolean)
             ' The value is stored before the loop so the recomputed Any includes it.
-            propSelectedMethod(CInt(Method)) = vSelectedMethod
+            propSelectedMethod(Method) = vSelectedMethod
             Dim AllSelected As Boolean = True
             For QSLmethod As enumMethod = enumMethod.Card To enumMethod.eQSL
                 AllSelected = AllSelected And SelectedMethod(QSLmethod)
             Next
             ' This overwrites whatever was just stored, so setting Any directly has no lasting
             ' effect.
-            propSelectedMethod(CInt(enumMethod.Any)) = AllSelected
+            propSelectedMethod(enumMethod.Any) = AllSelected
             ' The local named Color hides the Drawing.Color type, so the type must be fully
             ' qualified below.
             Dim Color As Drawing.Color

@@ -101,7 +101,7 @@ Partial Public Class frmAwardStatistics
 
             Call InitASCII()
             Call InitializeProgramInfo(2)
-            Me.Text = CStr(MyTitle & " (Version " & MyVersion & ")")
+            Me.Text = MyTitle & " (Version " & MyVersion & ")"
 
             Call DisplayDonationScreen(True, True)
 
@@ -115,7 +115,7 @@ Partial Public Class frmAwardStatistics
             Call InitADIF()
 
             'Load setup data or get it from the user.
-            SetupFileName = CStr(MyDataPath & MyName & ".xml")
+            SetupFileName = MyDataPath & MyName & ".xml"
             If My.Computer.FileSystem.FileExists(SetupFileName) Then
                 ' LoadSetupData reports its error text through strTemp. Choosing Yes deletes the
                 ' file, so the next start takes the first-use path through the setup dialog.
@@ -145,10 +145,10 @@ Partial Public Class frmAwardStatistics
 
             'Load & verify log data.
             Do While My.Computer.FileSystem.FileExists(SetupData.LogFileName) = False
-                strTemp = CStr("Log data file cannot be found!" & vbCrLf & vbCrLf & _
+                strTemp = "Log data file cannot be found!" & vbCrLf & vbCrLf & _
                 "Do you want to select a new log data file?  " & vbCrLf & vbCrLf & _
                 "If you select ""No"", the program will terminate." & vbCrLf & vbCrLf & _
-                "If you select ""Cancel"", the setup data file will be reset & the program will terminate.")
+                "If you select ""Cancel"", the setup data file will be reset & the program will terminate."
                 Select Case MsgBox(strTemp, MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Critical, "LOG DATA FILE NOT FOUND!")
                     Case MsgBoxResult.Yes
                         enmResponse = frmSetup.ShowDialog

@@ -166,9 +166,9 @@ Partial Public Class frmAwardStatistics
          barLogProgress.Maximum = Math.Max(strArray.Length - 1, 0)
 
          For Rec = 0 To strArray.Length - 1
-            barLogProgress.Value = CInt(Rec)
+            barLogProgress.Value = Rec
             pnlLoadProgress.Update()
-            strADIlog = strArray(CInt(Rec))
+            strADIlog = strArray(Rec)
             If strADIlog.Length > 0 Then
                drow = dsADIFlog.Tables("Log").NewRow
                Do Until strADIlog = ""

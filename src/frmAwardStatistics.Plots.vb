@@ -63,9 +63,9 @@ Partial Public Class frmAwardStatistics
             ' below as the header text of the chart columns.
             For nEntity = 1 To NrEntities
                 'plot MIXED box
-                If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Mixed, enumStatus.STATUS_Confirmed)) > 0 Then
+                If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Mixed, enumStatus.STATUS_Confirmed) > 0 Then
                     mStatus = enumStatus.STATUS_Confirmed
-                ElseIf CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Mixed, enumStatus.STATUS_Worked)) > 0 Then
+                ElseIf DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Mixed, enumStatus.STATUS_Worked) > 0 Then
                     mStatus = enumStatus.STATUS_Worked
                 Else
                     mStatus = enumStatus.STATUS_Needed
@@ -94,14 +94,14 @@ Partial Public Class frmAwardStatistics
                 End Select
 
                 'plot CW box
-                If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Cw, enumStatus.STATUS_Confirmed)) > 0 Then
+                If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Cw, enumStatus.STATUS_Confirmed) > 0 Then
                     nHeaderCW_Worked = CUShort(nHeaderCW_Worked + 1)
                     nHeaderCW_Confirmed = CUShort(nHeaderCW_Confirmed + 1)
 
                     dataDXCClist.Rows(nEntity - 1).Cells(2).Value = "Confirmed"
                     dataDXCClist.Rows(nEntity - 1).Cells(2).Style.BackColor = System.Drawing.Color.FromArgb(CInt(Val(SetupData.ConfirmedColor)))
                 Else
-                    If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Cw, enumStatus.STATUS_Worked)) > 0 Then
+                    If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Cw, enumStatus.STATUS_Worked) > 0 Then
                         nHeaderCW_Worked = CUShort(nHeaderCW_Worked + 1)
 
                         dataDXCClist.Rows(nEntity - 1).Cells(2).Value = "Worked"
@@ -113,14 +113,14 @@ Partial Public Class frmAwardStatistics
                 End If
 
                 'plot PHONE box
-                If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Phone, enumStatus.STATUS_Confirmed)) > 0 Then
+                If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Phone, enumStatus.STATUS_Confirmed) > 0 Then
                     nHeaderPhone_Worked = CUShort(nHeaderPhone_Worked + 1)
                     nHeaderPhone_Confirmed = CUShort(nHeaderPhone_Confirmed + 1)
 
                     dataDXCClist.Rows(nEntity - 1).Cells(3).Value = "Confirmed"
                     dataDXCClist.Rows(nEntity - 1).Cells(3).Style.BackColor = System.Drawing.Color.FromArgb(CInt(Val(SetupData.ConfirmedColor)))
                 Else
-                    If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Phone, enumStatus.STATUS_Worked)) > 0 Then
+                    If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Phone, enumStatus.STATUS_Worked) > 0 Then
                         nHeaderPhone_Worked = CUShort(nHeaderPhone_Worked + 1)
 
                         dataDXCClist.Rows(nEntity - 1).Cells(3).Value = "Worked"
@@ -132,7 +132,7 @@ Partial Public Class frmAwardStatistics
                 End If
 
                 'plot RTTY box
-                If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_RTTY, enumStatus.STATUS_Confirmed)) > 0 Then
+                If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_RTTY, enumStatus.STATUS_Confirmed) > 0 Then
                     ' The RTTY column and bar are fed by the MODE_RTTY counts, where Digital is counted too.
                     nHeaderRTTY_Worked = CUShort(nHeaderRTTY_Worked + 1)
                     nHeaderRTTY_Confirmed = CUShort(nHeaderRTTY_Confirmed + 1)
@@ -140,7 +140,7 @@ Partial Public Class frmAwardStatistics
                     dataDXCClist.Rows(nEntity - 1).Cells(4).Value = "Confirmed"
                     dataDXCClist.Rows(nEntity - 1).Cells(4).Style.BackColor = System.Drawing.Color.FromArgb(CInt(Val(SetupData.ConfirmedColor)))
                 Else
-                    If CUInt(DXCCcounts(nEntity, SelectedBand, enumMode.MODE_RTTY, enumStatus.STATUS_Worked)) > 0 Then
+                    If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_RTTY, enumStatus.STATUS_Worked) > 0 Then
                         nHeaderRTTY_Worked = CUShort(nHeaderRTTY_Worked + 1)
 
                         dataDXCClist.Rows(nEntity - 1).Cells(4).Value = "Worked"
