@@ -22,8 +22,8 @@ Partial Public Class frmAwardStatistics
         Try
 
             ' ReDim discards earlier results, so every run starts from zero.
-            ReDim DXCCstatus(NrEntities, 11, 3)
-            ReDim DXCCcounts(NrEntities, 11, 3, 2) 'for band and mode
+            ReDim DXCCstatus(NrEntities, enumBand.BAND_All, enumMode.MODE_Full)
+            ReDim DXCCcounts(NrEntities, enumBand.BAND_All, enumMode.MODE_Full, enumStatus.STATUS_Confirmed) 'for band and mode
 
             Dim RecMethod As enumMethod
             For I = 0 To LogData.Length - 1
@@ -37,8 +37,8 @@ Partial Public Class frmAwardStatistics
                 Status = enumStatus.STATUS_Worked
 
                 RecNr = GetDXCCrecordNr(LogData(I).Entity)
-                ' A record number of 65535 (the UInt16 maximum) is skipped and counts nowhere.
-                If RecNr <> 65535 Then
+                ' An unknown entity (NO_ENTITY) is skipped and counts nowhere.
+                If RecNr <> NO_ENTITY Then
 
                     If DeletedStatusOK(DeletedOkay, RecNr) Then 'Don't include any deleted things
 
@@ -46,7 +46,7 @@ Partial Public Class frmAwardStatistics
 
                             ' Without eQSLokay, the Any, Electronic and eQSL methods cannot raise
                             ' the status.
-                            For RecMethod = enumMethod.Any To 6
+                            For RecMethod = enumMethod.Any To enumMethod.eQSL
                                 If eQSLokay Then
                                     If SelectedMethod(RecMethod) Then Status = CType(Math.Max(LogData(I).Status(RecMethod), Status), enumStatus)
                                 Else
@@ -61,24 +61,24 @@ Partial Public Class frmAwardStatistics
 
                             ' Max keeps the highest status seen, so a later worked-only contact
                             ' never lowers an earlier one.
-                            DXCCstatus(RecNr, 0, 0) = CType(Math.Max(DXCCstatus(RecNr, 0, 0), Status), enumStatus)
-                            DXCCstatus(RecNr, 0, Mode) = CType(Math.Max(DXCCstatus(RecNr, 0, Mode), Status), enumStatus)
-                            DXCCstatus(RecNr, Band, 0) = CType(Math.Max(DXCCstatus(RecNr, Band, 0), Status), enumStatus)
+                            DXCCstatus(RecNr, enumBand.BAND_Any, enumMode.MODE_Mixed) = CType(Math.Max(DXCCstatus(RecNr, enumBand.BAND_Any, enumMode.MODE_Mixed), Status), enumStatus)
+                            DXCCstatus(RecNr, enumBand.BAND_Any, Mode) = CType(Math.Max(DXCCstatus(RecNr, enumBand.BAND_Any, Mode), Status), enumStatus)
+                            DXCCstatus(RecNr, Band, enumMode.MODE_Mixed) = CType(Math.Max(DXCCstatus(RecNr, Band, enumMode.MODE_Mixed), Status), enumStatus)
                             DXCCstatus(RecNr, Band, Mode) = CType(Math.Max(DXCCstatus(RecNr, Band, Mode), Status), enumStatus)
                             ' Flags are set to 1, not added, so an entity counts once per cell
-                            ' however many contacts it has. Slot 1 is worked, slot 2 confirmed.
-                            DXCCcounts(RecNr, Band, Mode, 1) = 1 'total
+                            ' however many contacts it has.
+                            DXCCcounts(RecNr, Band, Mode, enumStatus.STATUS_Worked) = 1 'total
 
-                            DXCCcounts(RecNr, Band, 0, 1) = 1
-                            DXCCcounts(RecNr, 0, Mode, 1) = 1
-                            DXCCcounts(RecNr, 0, 0, 1) = 1
+                            DXCCcounts(RecNr, Band, enumMode.MODE_Mixed, enumStatus.STATUS_Worked) = 1
+                            DXCCcounts(RecNr, enumBand.BAND_Any, Mode, enumStatus.STATUS_Worked) = 1
+                            DXCCcounts(RecNr, enumBand.BAND_Any, enumMode.MODE_Mixed, enumStatus.STATUS_Worked) = 1
 
                             If Status = enumStatus.STATUS_Confirmed Then
-                                DXCCcounts(RecNr, Band, Mode, 2) = 1 'confirmed totals
+                                DXCCcounts(RecNr, Band, Mode, enumStatus.STATUS_Confirmed) = 1 'confirmed totals
 
-                                DXCCcounts(RecNr, Band, 0, 2) = 1
-                                DXCCcounts(RecNr, 0, Mode, 2) = 1
-                                DXCCcounts(RecNr, 0, 0, 2) = 1
+                                DXCCcounts(RecNr, Band, enumMode.MODE_Mixed, enumStatus.STATUS_Confirmed) = 1
+                                DXCCcounts(RecNr, enumBand.BAND_Any, Mode, enumStatus.STATUS_Confirmed) = 1
+                                DXCCcounts(RecNr, enumBand.BAND_Any, enumMode.MODE_Mixed, enumStatus.STATUS_Confirmed) = 1
 
                             End If
                         End If
@@ -92,8 +92,8 @@ Partial Public Class frmAwardStatistics
             For J = 1 To NrEntities
                 For Band = enumBand.BAND_Any To enumBand.BAND_All
                     For Mode = enumMode.MODE_Mixed To enumMode.MODE_Full
-                        DXCCcounts(0, Band, Mode, 1) = DXCCcounts(0, Band, Mode, 1) + DXCCcounts(J, Band, Mode, 1)
-                        DXCCcounts(0, Band, Mode, 2) = DXCCcounts(0, Band, Mode, 2) + DXCCcounts(J, Band, Mode, 2)
+                        DXCCcounts(0, Band, Mode, enumStatus.STATUS_Worked) = DXCCcounts(0, Band, Mode, enumStatus.STATUS_Worked) + DXCCcounts(J, Band, Mode, enumStatus.STATUS_Worked)
+                        DXCCcounts(0, Band, Mode, enumStatus.STATUS_Confirmed) = DXCCcounts(0, Band, Mode, enumStatus.STATUS_Confirmed) + DXCCcounts(J, Band, Mode, enumStatus.STATUS_Confirmed)
                     Next Mode
                 Next Band
             Next J

@@ -107,7 +107,7 @@ Partial Public Class frmAwardStatistics
 
             'Display startup screen.
             Call frmSplash.Display(MyTitle, "Version " & MyVersion, "Quality Software by " & vbCrLf & _
-                "Bluefield Labs", MyCopyright, 4, False, False)
+                "Bluefield Labs", MyCopyright, enumPosition.POSITION_CENTER, False, False)
 
             ' Entities must be loaded before the entity list is filled below, and the ADIF mode
             ' list before any log's {ADIF} mask is read.

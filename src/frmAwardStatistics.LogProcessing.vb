@@ -358,14 +358,14 @@ Partial Public Class frmAwardStatistics
             If Not SeteQSLStatus(strConfirmedeQSLBuff1, strConfirmedeQSLBuff2, LogData(Rec), ErrMsg) Then Throw New ApplicationException(ErrMsg)
             If Not SetElectronicStatus(strConfirmedElectronicBuff1, strConfirmedElectronicBuff2, LogData(Rec), ErrMsg) Then Throw New ApplicationException(ErrMsg)
 
-            ' Method slots 1 to 6 are filled by the six Set*Status calls above, so those calls
-            ' must run first. Slot 0 becomes Confirmed if any method confirmed, otherwise Worked,
+            ' Method slots Card to eQSL are filled by the six Set*Status calls above, so those calls
+            ' must run first. The Any slot becomes Confirmed if any method confirmed, otherwise Worked,
             ' so every logged contact counts at least as worked.
-            If ((LogData(Rec).Status(2) = enumStatus.STATUS_Confirmed) Or (LogData(Rec).Status(3) = enumStatus.STATUS_Confirmed) Or (LogData(Rec).Status(1) = enumStatus.STATUS_Confirmed) Or
-               (LogData(Rec).Status(5) = enumStatus.STATUS_Confirmed) Or (LogData(Rec).Status(6) = enumStatus.STATUS_Confirmed) Or (LogData(Rec).Status(4) = enumStatus.STATUS_Confirmed)) Then
-               LogData(Rec).Status(0) = enumStatus.STATUS_Confirmed
+            If ((LogData(Rec).Status(enumMethod.Direct) = enumStatus.STATUS_Confirmed) Or (LogData(Rec).Status(enumMethod.Bureau) = enumStatus.STATUS_Confirmed) Or (LogData(Rec).Status(enumMethod.Card) = enumStatus.STATUS_Confirmed) Or
+               (LogData(Rec).Status(enumMethod.LOTW) = enumStatus.STATUS_Confirmed) Or (LogData(Rec).Status(enumMethod.eQSL) = enumStatus.STATUS_Confirmed) Or (LogData(Rec).Status(enumMethod.Electronic) = enumStatus.STATUS_Confirmed)) Then
+               LogData(Rec).Status(enumMethod.Any) = enumStatus.STATUS_Confirmed
             Else
-               LogData(Rec).Status(0) = enumStatus.STATUS_Worked
+               LogData(Rec).Status(enumMethod.Any) = enumStatus.STATUS_Worked
             End If
          Next
 
@@ -429,7 +429,7 @@ Partial Public Class frmAwardStatistics
          Dim Status As enumStatus
 
          'Zero WAS data...
-         ReDim WASstatus(0 To 50, 0 To 11, 0 To 4)
+         ReDim WASstatus(0 To 50, 0 To enumBand.BAND_All, 0 To enumMode.MODE_Digital)
 
          'Summarize by State
          For Rec = 0 To LogData.Length - 1
@@ -440,11 +440,11 @@ Partial Public Class frmAwardStatistics
             ' DC contacts are folded into MD before any totals are taken.
             If StateNr = GetStateNr("DC") Then StateNr = GetStateNr("MD")  'MD and DC are treated as the same state.
             Status = enumStatus.STATUS_Needed
-            ' Only records with a state (not &HFF), one of entities 291, 6 or 110, and a known
+            ' Only records with a state (not NO_STATE), one of entities 291, 6 or 110, and a known
             ' band and mode are counted.
-            If (StateNr <> &HFF) And (EntityBuff = 291 Or EntityBuff = 6 Or EntityBuff = 110) And (BandBuff <> enumBand.BAND_None) And (ModeBuff <> enumMode.MODE_None) Then
+            If (StateNr <> NO_STATE) And (EntityBuff = 291 Or EntityBuff = 6 Or EntityBuff = 110) And (BandBuff <> enumBand.BAND_None) And (ModeBuff <> enumMode.MODE_None) Then
                'Assume enumStatus is set in ascending order from unkown to confirmed...
-               For q As enumMethod = enumMethod.Any To CType(6, enumMethod)
+               For q As enumMethod = enumMethod.Any To enumMethod.eQSL
                   ' Status starts at Needed and rises to the best status among the methods the
                   ' user has selected.
                   If SelectedMethod(q) Then Status = CType(Math.Max(LogData(Rec).Status(q), Status), enumStatus)
@@ -527,11 +527,10 @@ Partial Public Class frmAwardStatistics
          GetDXCCcounts(False, False)
          ChallengeConfirmed = 0
          ChallengeWorked = 0
-         ' The sum runs per band, so one entity worked on three bands adds 3. Index 1 holds worked
-         ' counts and index 2 holds confirmed counts.
+         ' The sum runs per band, so one entity worked on three bands adds 3.
          For Band As enumBand = enumBand.BAND_160m To enumBand.BAND_10m
-            ChallengeWorked += DXCCcounts(0, Band, 0, 1)
-            ChallengeConfirmed += DXCCcounts(0, Band, 0, 2)
+            ChallengeWorked += DXCCcounts(0, Band, enumMode.MODE_Mixed, enumStatus.STATUS_Worked)
+            ChallengeConfirmed += DXCCcounts(0, Band, enumMode.MODE_Mixed, enumStatus.STATUS_Confirmed)
          Next
       Catch Ex As Exception
          LogException(Ex, True)

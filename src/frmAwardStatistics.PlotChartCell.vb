@@ -61,36 +61,36 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            ' The order of the tests decides the colour. Slot 1, the worked count,
-                            ' is tested first. If it is zero the cell is needed, whatever slot 2
-                            ' holds. Only after that is slot 2, the confirmed count, compared with
+                            ' The order of the tests decides the colour. The worked count is
+                            ' tested first. If it is zero the cell is needed, whatever the
+                            ' confirmed count. Only after that is the confirmed count compared with
                             ' 100. Examples: worked 0 gives needed. Worked 140 with confirmed 99
                             ' gives the worked colour. Worked 140 with confirmed 100 gives the
-                            ' confirmed colour. With the tests swapped, a slot with confirmed 100
+                            ' confirmed colour. With the tests swapped, a cell with confirmed 100
                             ' and worked 0 would be painted as confirmed instead of needed.
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 ' The needed branch writes the literal "0" to both labels instead
-                                ' of reading the array. Slot 2 is never read here, so a nonzero
-                                ' confirmed count paired with zero worked is shown as 0.
+                                ' of reading the array. The confirmed count is not read here, so a
+                                ' nonzero confirmed count paired with zero worked is shown as 0.
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                ' Slot 1 feeds the Worked label and slot 2 feeds the Confirmed
-                                ' label. The same two slots also drive the colour test above.
+                                ' The worked count feeds the Worked label and the confirmed count
+                                ' the Confirmed label. The same two counts also drive the colour test.
                                 ' Moving either count to another slot means changing the test and
                                 ' both label assignments, in every block that reads DXCCcounts.
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 ' This branch is reached only when worked is nonzero and confirmed
                                 ' is 100 or more. Exactly 100 lands here because the test above
                                 ' uses strictly less than. For example, worked 130 with confirmed
                                 ' 100 shows 130 and 100 on ChartConfirmedColor.
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         ' Example for CW on the any-band row: worked 260 with confirmed 240 paints
@@ -100,18 +100,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         ' Example for phone on the any-band row: worked 90 with confirmed 40
@@ -121,40 +121,40 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         ' Example for RTTY on the any-band row: worked 0 paints pnlRTTYAnyBand in
-                        ' ChartNeededColor and shows 0 and 0. Slot 2 is not consulted in that
-                        ' case.
+                        ' ChartNeededColor and shows 0 and 0. The confirmed count is not consulted
+                        ' in that case.
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -170,18 +170,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -189,18 +189,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -208,18 +208,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -227,23 +227,23 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
 
-                ' Example for 80 m phone: slot 1 = 210 and slot 2 = 185. pnlPhone80m becomes
+                ' Example for 80 m phone: worked 210 and confirmed 185. pnlPhone80m becomes
                 ' ChartConfirmedColor, lblPhone80mWorked shows 210 and lblPhone80mConfirmed shows
                 ' 185.
                 Case enumBand.BAND_80m
@@ -254,18 +254,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -273,18 +273,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -292,18 +292,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -311,18 +311,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -338,18 +338,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -357,18 +357,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -376,18 +376,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -395,18 +395,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -422,18 +422,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -441,18 +441,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -463,8 +463,8 @@ Partial Public Class frmAwardStatistics
                             ' 30 m phone is the one not-applicable cell. It is painted a fixed
                             ' Gray instead of ChartNeededColor, ChartWorkedColor or
                             ' ChartConfirmedColor. DXCCcounts is never read for this band and
-                            ' mode, so nothing stored at DXCCcounts(0, CInt(BAND_30m),
-                            ' CInt(MODE_Phone), 1) or 2 can change this cell. The three lookups
+                            ' mode, so neither its worked nor its confirmed count can change
+                            ' this cell. The three lookups
                             ' above still run, so pnlPhone30m, lblPhone30mWorked and
                             ' lblPhone30mConfirmed must still be found. If they are not, the
                             ' assignments below throw and the Catch ends the program.
@@ -475,32 +475,32 @@ Partial Public Class frmAwardStatistics
                             myWorked.Text = ""
                             myConfirmed.Text = ""
 
-                        ' On 30 m only phone is excluded. RTTY here reads DXCCcounts(0,
-                        ' CInt(BAND_30m), CInt(MODE_RTTY), 1) and 2 like any other cell, and can
-                        ' become needed, worked or confirmed.
+                        ' On 30 m only phone is excluded. RTTY here reads its worked and
+                        ' confirmed counts like any other cell, and can become needed, worked or
+                        ' confirmed.
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
 
                 ' Example for 20 m mixed: worked 0 paints pnlMixed20m in ChartNeededColor and puts
-                ' 0 in both labels, even if slot 2 is nonzero.
+                ' 0 in both labels, even if the confirmed count is nonzero.
                 Case enumBand.BAND_20m
                     Band = "20m"
                     Select Case M
@@ -509,18 +509,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -528,18 +528,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -547,18 +547,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -566,18 +566,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -592,18 +592,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -611,18 +611,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -630,18 +630,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -649,18 +649,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -676,18 +676,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -695,18 +695,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -714,18 +714,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -733,18 +733,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -760,18 +760,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -779,18 +779,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -798,18 +798,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -817,18 +817,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -843,18 +843,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -862,18 +862,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -881,18 +881,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -900,18 +900,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -927,18 +927,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -946,18 +946,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -965,18 +965,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -984,18 +984,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select
@@ -1011,18 +1011,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_CW
@@ -1030,18 +1030,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_Phone
@@ -1049,18 +1049,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                         Case enumMode.MODE_RTTY
@@ -1068,18 +1068,18 @@ Partial Public Class frmAwardStatistics
                             GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
                             GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
-                            If DXCCcounts(0, CInt(B), CInt(M), 1) = 0 Then
+                            If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
                                 myConfirmed.Text = "0"
-                            ElseIf DXCCcounts(0, CInt(B), CInt(M), 2) < 100 Then
+                            ElseIf DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed) < 100 Then
                                 myParent.BackColor = ChartWorkedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             Else
                                 myParent.BackColor = ChartConfirmedColor
-                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 1))
-                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), 2))
+                                myWorked.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked))
+                                myConfirmed.Text = CStr(DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Confirmed))
                             End If
 
                     End Select

@@ -6,7 +6,7 @@ Partial Public Class frmAwardStatistics
 
 #Region "Plotts"
     ''' <summary>
-    ''' Fills every chart cell: each mode from Mixed to Digital, each band from BAND_Any up to 11,
+    ''' Fills every chart cell: each mode from Mixed to Digital, each band from BAND_Any to BAND_All,
     ''' and each status from Needed to Confirmed. This relies on the enum values being consecutive.
     ''' The challenge cell is drawn once, after the loops.
     ''' </summary>
@@ -18,7 +18,7 @@ Partial Public Class frmAwardStatistics
 
         Try
             For Mode = enumMode.MODE_Mixed To enumMode.MODE_Digital
-                For Band = enumBand.BAND_Any To CType(11, enumBand)
+                For Band = enumBand.BAND_Any To enumBand.BAND_All
                     For Status = enumStatus.STATUS_Needed To enumStatus.STATUS_Confirmed
                         PlotChartCell(Mode, Band, Status)
                     Next Status
@@ -154,7 +154,7 @@ Partial Public Class frmAwardStatistics
 
             ' nMode is used directly as the enumMode value. Column nMode + 1 therefore relies on
             ' enumMode numbering Mixed, CW, Phone and RTTY as 0 to 3.
-            For nMode = 0 To 3
+            For nMode = enumMode.MODE_Mixed To enumMode.MODE_Full
                 dataChartWorked.Columns(nMode + 1).HeaderText = DXCCcounts(0, SelectedBand, nMode, enumStatus.STATUS_Worked)
                 dataChartConfirmed.Columns(nMode + 1).HeaderText = DXCCcounts(0, SelectedBand, nMode, enumStatus.STATUS_Confirmed)
             Next
@@ -490,8 +490,8 @@ Partial Public Class frmAwardStatistics
         Dim nState As Integer
 
         Try
-            ' If no name matches, this start value is kept and 255 is passed on unchanged.
-            StateNr = 255
+            ' If no name matches, this start value is kept and NO_STATE is passed on unchanged.
+            StateNr = NO_STATE
 
             If Len(Trim(StateStr)) = 2 Then
                 StateNr = GetStateNr(StateStr)

@@ -4,9 +4,9 @@ Partial Public Class frmAwardStatistics
 
     Private components As System.ComponentModel.IContainer
     ''' <summary>
-    ''' Upper bound is 6, so this holds seven flags, indices 0 to 6.
+    ''' One flag per enumMethod value, Any to eQSL.
     ''' </summary>
-    Private propSelectedMethod(6) As Boolean
+    Private propSelectedMethod(enumMethod.eQSL) As Boolean
     Private IsStartup As Boolean
 
     Private ChartNeededColor As Color = Color.FromArgb(255, 192, 192)
