@@ -1,11 +1,11 @@
 Partial Class frmAwardStatistics
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents lblLegendWorked As System.Windows.Forms.Panel
-    Friend WithEvents pnlLegendConfirmedText As System.Windows.Forms.Label
+    Friend WithEvents pnlLegendWorked As System.Windows.Forms.Panel
+    Friend WithEvents lblLegendConfirmedText As System.Windows.Forms.Label
     Friend WithEvents pnlLegendConfirmed As System.Windows.Forms.Panel
     Friend WithEvents lblLegendWorkedText As System.Windows.Forms.Label
-    Friend WithEvents pnlLegendNeededText As System.Windows.Forms.Label
+    Friend WithEvents lblLegendNeededText As System.Windows.Forms.Label
     Friend WithEvents pnlLegendNeeded As System.Windows.Forms.Panel
     Friend WithEvents pnlDXCCchartData As System.Windows.Forms.Panel
     Friend WithEvents pnlRTTY30m As System.Windows.Forms.Panel

@@ -18,7 +18,7 @@ Partial Public Class frmAwardStatistics
     ''' <summary>
     ''' Any failure in this form's handlers is logged, AbortProgram is set and the program ends.
     ''' </summary>
-    Private Sub frmWASstats_Move( _
+    Private Sub frmAwardStats_Move( _
         ByVal sender As Object, _
         ByVal e As System.EventArgs _
         ) Handles Me.Move

@@ -228,12 +228,12 @@ Partial Public Class frmAwardStatistics
         Me.pageDXCCchart.Controls.Add(Me.chkDeletedEntities)
         Me.pageDXCCchart.Controls.Add(Me.Label1)
         Me.pageDXCCchart.Controls.Add(Me.Label2)
-        Me.pageDXCCchart.Controls.Add(Me.pnlLegendNeededText)
+        Me.pageDXCCchart.Controls.Add(Me.lblLegendNeededText)
         Me.pageDXCCchart.Controls.Add(Me.pnlLegendNeeded)
-        Me.pageDXCCchart.Controls.Add(Me.pnlLegendConfirmedText)
+        Me.pageDXCCchart.Controls.Add(Me.lblLegendConfirmedText)
         Me.pageDXCCchart.Controls.Add(Me.pnlLegendConfirmed)
         Me.pageDXCCchart.Controls.Add(Me.lblLegendWorkedText)
-        Me.pageDXCCchart.Controls.Add(Me.lblLegendWorked)
+        Me.pageDXCCchart.Controls.Add(Me.pnlLegendWorked)
         Me.pageDXCCchart.Controls.Add(Me.pnlDXCCchart)
         Me.pageDXCCchart.Location = New System.Drawing.Point(4, 22)
         Me.pageDXCCchart.Name = "pageDXCCchart"
@@ -274,16 +274,16 @@ Partial Public Class frmAwardStatistics
         Me.Label2.Text = "Lower Number = Number Confirmed"
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'pnlLegendNeededText
+        'lblLegendNeededText
         '
-        Me.pnlLegendNeededText.AutoSize = True
-        Me.pnlLegendNeededText.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.pnlLegendNeededText.Location = New System.Drawing.Point(74, 325)
-        Me.pnlLegendNeededText.Name = "pnlLegendNeededText"
-        Me.pnlLegendNeededText.Size = New System.Drawing.Size(159, 19)
-        Me.pnlLegendNeededText.TabIndex = 6
-        Me.pnlLegendNeededText.Text = "=  0 Entities Worked"
-        Me.pnlLegendNeededText.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblLegendNeededText.AutoSize = True
+        Me.lblLegendNeededText.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLegendNeededText.Location = New System.Drawing.Point(74, 325)
+        Me.lblLegendNeededText.Name = "lblLegendNeededText"
+        Me.lblLegendNeededText.Size = New System.Drawing.Size(159, 19)
+        Me.lblLegendNeededText.TabIndex = 6
+        Me.lblLegendNeededText.Text = "=  0 Entities Worked"
+        Me.lblLegendNeededText.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'pnlLegendNeeded
         '
@@ -294,16 +294,16 @@ Partial Public Class frmAwardStatistics
         Me.pnlLegendNeeded.Size = New System.Drawing.Size(50, 20)
         Me.pnlLegendNeeded.TabIndex = 5
         '
-        'pnlLegendConfirmedText
+        'lblLegendConfirmedText
         '
-        Me.pnlLegendConfirmedText.AutoSize = True
-        Me.pnlLegendConfirmedText.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.pnlLegendConfirmedText.Location = New System.Drawing.Point(74, 382)
-        Me.pnlLegendConfirmedText.Name = "pnlLegendConfirmedText"
-        Me.pnlLegendConfirmedText.Size = New System.Drawing.Size(260, 19)
-        Me.pnlLegendConfirmedText.TabIndex = 4
-        Me.pnlLegendConfirmedText.Text = "=  100 or More Entities Confirmed"
-        Me.pnlLegendConfirmedText.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblLegendConfirmedText.AutoSize = True
+        Me.lblLegendConfirmedText.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLegendConfirmedText.Location = New System.Drawing.Point(74, 382)
+        Me.lblLegendConfirmedText.Name = "lblLegendConfirmedText"
+        Me.lblLegendConfirmedText.Size = New System.Drawing.Size(260, 19)
+        Me.lblLegendConfirmedText.TabIndex = 4
+        Me.lblLegendConfirmedText.Text = "=  100 or More Entities Confirmed"
+        Me.lblLegendConfirmedText.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'pnlLegendConfirmed
         '
@@ -325,14 +325,14 @@ Partial Public Class frmAwardStatistics
         Me.lblLegendWorkedText.Text = "=  Fewer than 100 Entities Confirmed"
         Me.lblLegendWorkedText.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'lblLegendWorked
+        'pnlLegendWorked
         '
-        Me.lblLegendWorked.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.lblLegendWorked.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.lblLegendWorked.Location = New System.Drawing.Point(18, 352)
-        Me.lblLegendWorked.Name = "lblLegendWorked"
-        Me.lblLegendWorked.Size = New System.Drawing.Size(50, 20)
-        Me.lblLegendWorked.TabIndex = 1
+        Me.pnlLegendWorked.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.pnlLegendWorked.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlLegendWorked.Location = New System.Drawing.Point(18, 352)
+        Me.pnlLegendWorked.Name = "pnlLegendWorked"
+        Me.pnlLegendWorked.Size = New System.Drawing.Size(50, 20)
+        Me.pnlLegendWorked.TabIndex = 1
         '
         'pnlDXCCchart
         '

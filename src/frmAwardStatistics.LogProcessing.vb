@@ -424,7 +424,7 @@ Partial Public Class frmAwardStatistics
          Dim Rec As Integer
          Dim BandBuff, BandOffset As enumBand
          Dim ModeBuff As enumMode
-         Dim EntityBuff, StateOffset As UShort
+         Dim EntityBuff, ModeOffset As UShort
          Dim StateNr As Byte
          Dim Status As enumStatus
 
@@ -451,9 +451,9 @@ Partial Public Class frmAwardStatistics
                Next
                ' Each cell keeps the highest status seen. A later, weaker record never lowers a
                ' cell.
-               WASstatus(StateNr, BandOffset, StateOffset) = CType(Math.Max(WASstatus(StateNr, BandOffset, StateOffset), Status), enumStatus)
+               WASstatus(StateNr, BandOffset, ModeOffset) = CType(Math.Max(WASstatus(StateNr, BandOffset, ModeOffset), Status), enumStatus)
                WASstatus(StateNr, BandOffset, ModeBuff) = CType(Math.Max(WASstatus(StateNr, BandOffset, ModeBuff), Status), enumStatus)
-               WASstatus(StateNr, BandBuff, StateOffset) = CType(Math.Max(WASstatus(StateNr, BandBuff, StateOffset), Status), enumStatus)
+               WASstatus(StateNr, BandBuff, ModeOffset) = CType(Math.Max(WASstatus(StateNr, BandBuff, ModeOffset), Status), enumStatus)
                WASstatus(StateNr, BandBuff, ModeBuff) = CType(Math.Max(WASstatus(StateNr, BandBuff, ModeBuff), Status), enumStatus)
             End If
          Next

@@ -30,9 +30,9 @@ Partial Public Class frmAwardStatistics
             Dim myParent As Control = Nothing
             Dim myWorked As Control = Nothing
             Dim myConfirmed As Control = Nothing
-            ' MyControlArray starts empty on every call and is handed to GetPanel and then to both
+            ' ErrMsg starts empty on every call and is handed to GetPanel and then to both
             ' GetLabel calls for the same cell. No value in it survives from one cell to the next.
-            Dim MyControlArray As String = ""
+            Dim ErrMsg As String = ""
 
             ' The outer Select picks the band and sets the band part of the control names. The
             ' inner Select picks the mode. Each inner Case repeats the lookup and the three-way
@@ -58,9 +58,9 @@ Partial Public Class frmAwardStatistics
                             ' pnlMixedAnyBand, lblMixedAnyBandWorked and lblMixedAnyBandConfirmed.
                             ' These strings are the names looked up, so they and the form's
                             ' control names have to stay in step.
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             ' The order of the tests decides the colour. The worked count is
                             ' tested first. If it is zero the cell is needed, whatever the
                             ' confirmed count. Only after that is the confirmed count compared with
@@ -97,9 +97,9 @@ Partial Public Class frmAwardStatistics
                         ' pnlCWAnyBand in ChartConfirmedColor and shows 260 and 240.
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -118,9 +118,9 @@ Partial Public Class frmAwardStatistics
                         ' paints pnlPhoneAnyBand in ChartWorkedColor and shows 90 and 40.
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -140,9 +140,9 @@ Partial Public Class frmAwardStatistics
                         ' in that case.
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -167,9 +167,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -186,9 +186,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -205,9 +205,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -224,9 +224,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -251,9 +251,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -270,9 +270,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -289,9 +289,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -308,9 +308,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -335,9 +335,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -354,9 +354,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -373,9 +373,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -392,9 +392,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -419,9 +419,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -438,9 +438,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -457,9 +457,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             ' 30 m phone is the one not-applicable cell. It is painted a fixed
                             ' Gray instead of ChartNeededColor, ChartWorkedColor or
                             ' ChartConfirmedColor. DXCCcounts is never read for this band and
@@ -480,9 +480,9 @@ Partial Public Class frmAwardStatistics
                         ' confirmed.
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -506,9 +506,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -525,9 +525,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -544,9 +544,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -563,9 +563,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -589,9 +589,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -608,9 +608,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -627,9 +627,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -646,9 +646,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -673,9 +673,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -692,9 +692,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -711,9 +711,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -730,9 +730,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -757,9 +757,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -776,9 +776,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -795,9 +795,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -814,9 +814,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -840,9 +840,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -859,9 +859,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -878,9 +878,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -897,9 +897,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -924,9 +924,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -943,9 +943,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -962,9 +962,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -981,9 +981,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -1008,9 +1008,9 @@ Partial Public Class frmAwardStatistics
                     Select Case M
                         Case enumMode.MODE_Mixed
                             Mode = "Mixed"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -1027,9 +1027,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_CW
                             Mode = "CW"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -1046,9 +1046,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_Phone
                             Mode = "Phone"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"
@@ -1065,9 +1065,9 @@ Partial Public Class frmAwardStatistics
 
                         Case enumMode.MODE_RTTY
                             Mode = "RTTY"
-                            GetPanel("pnl" & Mode & Band, myParent, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, MyControlArray)
-                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, MyControlArray)
+                            GetPanel("pnl" & Mode & Band, myParent, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Worked", myParent, myWorked, ErrMsg)
+                            GetLabel("lbl" & Mode & Band & "Confirmed", myParent, myConfirmed, ErrMsg)
                             If DXCCcounts(0, CInt(B), CInt(M), enumStatus.STATUS_Worked) = 0 Then
                                 myParent.BackColor = ChartNeededColor
                                 myWorked.Text = "0"

@@ -94,14 +94,14 @@ Partial Public Class frmAwardStatistics
                 End Select
 
                 'plot CW box
-                If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Cw, enumStatus.STATUS_Confirmed) > 0 Then
+                If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_CW, enumStatus.STATUS_Confirmed) > 0 Then
                     nHeaderCW_Worked = CUShort(nHeaderCW_Worked + 1)
                     nHeaderCW_Confirmed = CUShort(nHeaderCW_Confirmed + 1)
 
                     dataDXCClist.Rows(nEntity - 1).Cells(2).Value = "Confirmed"
                     dataDXCClist.Rows(nEntity - 1).Cells(2).Style.BackColor = System.Drawing.Color.FromArgb(CInt(Val(SetupData.ConfirmedColor)))
                 Else
-                    If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_Cw, enumStatus.STATUS_Worked) > 0 Then
+                    If DXCCcounts(nEntity, SelectedBand, enumMode.MODE_CW, enumStatus.STATUS_Worked) > 0 Then
                         nHeaderCW_Worked = CUShort(nHeaderCW_Worked + 1)
 
                         dataDXCClist.Rows(nEntity - 1).Cells(2).Value = "Worked"

@@ -107,22 +107,22 @@ Friend Class frmHelp
       ' Dimension variables.
 
       ' Positioning and sizing parameters for the rich text box.
-      Dim intRtbHelpLeft As Single = 8
-      Dim intRtbHelpTop As Single = 8
-      Dim intRtbHelpWidth As Single = Me.ClientRectangle.Width - 16
+      Dim sngRtbHelpLeft As Single = 8
+      Dim sngRtbHelpTop As Single = 8
+      Dim sngRtbHelpWidth As Single = Me.ClientRectangle.Width - 16
       ' 20 covers an 8 top margin, a 4 gap above the button and 8 below it. With a 566x406 client
       ' and a 32-high button, the box is 550x354 and the button top is 366.
-      Dim intRtbHelpHeight As Single = Me.ClientRectangle.Height - btnExitHelp.Height - 20
+      Dim sngRtbHelpHeight As Single = Me.ClientRectangle.Height - btnExitHelp.Height - 20
 
       ' Re-size and position the htlp text box.
-      rtbHelp.SetBounds(CInt(intRtbHelpLeft), CInt(intRtbHelpTop), CInt(intRtbHelpWidth), CInt(intRtbHelpHeight))
+      rtbHelp.SetBounds(CInt(sngRtbHelpLeft), CInt(sngRtbHelpTop), CInt(sngRtbHelpWidth), CInt(sngRtbHelpHeight))
 
       ' Position and size the button.
       ' Ignore this error as we're not actually setting the heighth.
-      intRtbHelpLeft = 8
-      intRtbHelpTop = intRtbHelpTop + intRtbHelpHeight + 4
+      sngRtbHelpLeft = 8
+      sngRtbHelpTop = sngRtbHelpTop + sngRtbHelpHeight + 4
       ' Height is passed as 0 but left out of BoundsSpecified, so the button keeps its height.
-      btnExitHelp.SetBounds(CInt(intRtbHelpLeft), CInt(intRtbHelpTop), CInt(intRtbHelpWidth), 0, BoundsSpecified.Y Or BoundsSpecified.Width Or BoundsSpecified.X)
+      btnExitHelp.SetBounds(CInt(sngRtbHelpLeft), CInt(sngRtbHelpTop), CInt(sngRtbHelpWidth), 0, BoundsSpecified.Y Or BoundsSpecified.Width Or BoundsSpecified.X)
 
     Catch err As Exception
       MsgBox("Error re-sizing Help window!" & vbCrLf & vbCrLf & err.Message, _

@@ -240,12 +240,12 @@ Public Module modADIF
         'returns a mode type "CW", "PH", "RTTY", "DIG" given the specific
         'ADIF mode like "SSB, AM, DV16, OLIVIA32", etc...
 
-        For intValue As Integer = 0 To ADIF_Modes.Length - 1
+        For intIndex As Integer = 0 To ADIF_Modes.Length - 1
 
             ' ModeName is used as a Like pattern and matched without regard to case. The first
             ' pattern that matches, in spec-file order, decides the type, so narrower patterns
             ' must come before broader ones. A mode that matches nothing returns "??".
-            If strMode Like ADIF_Modes(intValue).ModeName Then Return ADIF_Modes(intValue).ModeType
+            If strMode Like ADIF_Modes(intIndex).ModeName Then Return ADIF_Modes(intIndex).ModeType
 
         Next
 
@@ -258,13 +258,13 @@ Public Module modADIF
         'returns a mode type enumeration "CW", "PH", "RTTY", "DIG" given the specific
         'ADIF mode like "SSB, AM, DV16, OLIVIA32", etc...
 
-        For intValue As Integer = 0 To ADIF_Modes.Length - 1
+        For intIndex As Integer = 0 To ADIF_Modes.Length - 1
 
-            If strMode Like ADIF_Modes(intValue).ModeName Then
+            If strMode Like ADIF_Modes(intIndex).ModeName Then
 
                 ' A match with a type outside the four listed still ends the search and returns
                 ' MODE_None. Later patterns are not tried.
-                Select Case ADIF_Modes(intValue).ModeType
+                Select Case ADIF_Modes(intIndex).ModeType
 
                     Case "CW" : Return modAwardStatistics.enumMode.MODE_CW
                     Case "PH" : Return modAwardStatistics.enumMode.MODE_Phone

@@ -729,10 +729,10 @@ Module modCommon
 	End Function
 
 	Friend Function IsInList(ByVal strItem As String, ByVal strList As String()) As Boolean
-		Dim strIndex As Integer
+		Dim Index As Integer
 
-		For strIndex = 0 To strList.Length - 1
-			If strItem = strList(strIndex) Then Return True
+		For Index = 0 To strList.Length - 1
+			If strItem = strList(Index) Then Return True
 		Next
 
 		Return False
@@ -742,11 +742,11 @@ Module modCommon
 	''' True only when every item is in strList; an empty strItems gives True.
 	''' </summary>
 	Friend Function IsInList(ByVal strItems As String(), ByVal strList As String()) As Boolean
-		Dim strIndex As Integer
+		Dim Index As Integer
 
 		IsInList = True
-		For strIndex = 0 To strItems.Length - 1
-			If Not IsInList(strItems(strIndex), strList) Then Return False
+		For Index = 0 To strItems.Length - 1
+			If Not IsInList(strItems(Index), strList) Then Return False
 		Next
 	End Function
 
