@@ -50,7 +50,7 @@ Partial Class frmAwardStatistics
     Friend WithEvents pnlCW12m As System.Windows.Forms.Panel
     Friend WithEvents lblCW12mWorked As System.Windows.Forms.Label
     Friend WithEvents lblCW12mConfirmed As System.Windows.Forms.Label
-    Friend WithEvents pnlCW10M As System.Windows.Forms.Panel
+    Friend WithEvents pnlCW10m As System.Windows.Forms.Panel
     Friend WithEvents lblCW10mWorked As System.Windows.Forms.Label
     Friend WithEvents lblCW10mConfirmed As System.Windows.Forms.Label
     Friend WithEvents pnlCW80m As System.Windows.Forms.Panel

@@ -415,7 +415,7 @@ Partial Public Class frmAwardStatistics
         Me.pnlDXCCchartData.Controls.Add(Me.pnlCW2m)
         Me.pnlDXCCchartData.Controls.Add(Me.pnlCW6m)
         Me.pnlDXCCchartData.Controls.Add(Me.pnlCW12m)
-        Me.pnlDXCCchartData.Controls.Add(Me.pnlCW10M)
+        Me.pnlDXCCchartData.Controls.Add(Me.pnlCW10m)
         Me.pnlDXCCchartData.Controls.Add(Me.pnlCW80m)
         Me.pnlDXCCchartData.Controls.Add(Me.pnlCW160m)
         Me.pnlDXCCchartData.Controls.Add(Me.pnlCWAnyBand)

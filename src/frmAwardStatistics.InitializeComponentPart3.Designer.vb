@@ -509,15 +509,15 @@ Partial Class frmAwardStatistics
         Me.lblCW12mConfirmed.TabIndex = 50
         Me.lblCW12mConfirmed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'pnlCW10M
+        'pnlCW10m
         '
-        Me.pnlCW10M.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pnlCW10M.Controls.Add(Me.lblCW10mWorked)
-        Me.pnlCW10M.Controls.Add(Me.lblCW10mConfirmed)
-        Me.pnlCW10M.Location = New System.Drawing.Point(450, 50)
-        Me.pnlCW10M.Name = "pnlCW10M"
-        Me.pnlCW10M.Size = New System.Drawing.Size(50, 50)
-        Me.pnlCW10M.TabIndex = 111
+        Me.pnlCW10m.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.pnlCW10m.Controls.Add(Me.lblCW10mWorked)
+        Me.pnlCW10m.Controls.Add(Me.lblCW10mConfirmed)
+        Me.pnlCW10m.Location = New System.Drawing.Point(450, 50)
+        Me.pnlCW10m.Name = "pnlCW10m"
+        Me.pnlCW10m.Size = New System.Drawing.Size(50, 50)
+        Me.pnlCW10m.TabIndex = 111
         '
         'lblCW10mWorked
         '

@@ -1072,7 +1072,7 @@ Partial Class frmAwardStatistics
         Me.pnlCW2m.ResumeLayout(False)
         Me.pnlCW6m.ResumeLayout(False)
         Me.pnlCW12m.ResumeLayout(False)
-        Me.pnlCW10M.ResumeLayout(False)
+        Me.pnlCW10m.ResumeLayout(False)
         Me.pnlCW80m.ResumeLayout(False)
         Me.pnlCW160m.ResumeLayout(False)
         Me.pnlCWAnyBand.ResumeLayout(False)
